@@ -44,6 +44,7 @@ Public Class main
     End Sub
 
     Private Sub ReloadToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReloadToolStripMenuItem.Click
+        nsbrowser.Refresh()
 nsload()
     End Sub
 
