@@ -18,7 +18,7 @@ Public Class main
     Private Sub nsbrowser_Navigating(sender As Object, e As WebBrowserNavigatingEventArgs) Handles nsbrowser.Navigating
         nsload()
     End Sub
-    Public Sub nsload()
+    Public Async Sub nsload()
 
         nsprogress.Show()
 
@@ -33,7 +33,7 @@ Public Class main
         For x = 0 To 100 Step 5
 
             nsprogress.Value = x
-            Threading.Thread.Sleep(35)
+            Await Threading.Tasks.Task.Delay(35)
 
 
         Next

@@ -28,8 +28,13 @@ Public Class BrowserTests
     Public Sub PageLoadHidesLoadingPanelAndProgressBar()
         Using form As New ZennoLor.main()
             form.Show()
-            PumpUntil(Function() Not form.Panel1.Visible)
+            PumpUntil(Function() Not form.Panel1.Visible AndAlso Not form.nsprogress.Visible)
             Assert.False(form.Panel1.Visible)
+            Assert.False(form.nsprogress.Visible)
+            ' A click hands the window back at once, while the bar still runs.
+            form.MenuStrip1.Items("ReloadToolStripMenuItem").PerformClick()
+            Assert.True(form.nsprogress.Visible)
+            PumpUntil(Function() Not form.nsprogress.Visible)
             Assert.False(form.nsprogress.Visible)
         End Using
     End Sub
